@@ -19,9 +19,6 @@ Public Class Form2
             myStreamWriter.Write("netsh wlan set hostednetwork mode=allow ssid=" + Chr(34) + netname.Text + Chr(34) + " key=" + Chr(34) + netkey.Text + Chr(34) + " >  outd.txt && netsh wlan start hostednetwork >>  outd.txt" + System.Environment.NewLine)
             myStreamWriter.Write("Exit" + System.Environment.NewLine)
             myprocess.WaitForExit()
-            If Not myprocess.HasExited Then
-                myprocess.Kill()
-            End If
             Dim myReader As New System.IO.StreamReader("outd.txt")
             Dim susp As String = myReader.ReadToEnd()
             myReader.Close()
