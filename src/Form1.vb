@@ -9,7 +9,7 @@ Public Class Form1
     Dim status2 As Integer
     Dim clients As String
     ''' <summary>
-    ''' Set to 1 by Timer1_Tick when netsh reports the status as Started.
+    ''' Set by each Timer1_Tick: 1 when netsh reports the status as Started, otherwise 0.
     ''' </summary>
     Dim is_wlan_running As Integer
     ''' <summary>
@@ -198,6 +198,7 @@ Public Class Form1
             Dim myReader As New System.IO.StreamReader("outc.txt")
             susp = myReader.ReadToEnd()
             status2 = 0
+            is_wlan_running = 0
             parts = susp.Split(New String() {System.Environment.NewLine}, StringSplitOptions.None)
             Dim line As String
             For Each line In parts
@@ -250,6 +251,12 @@ Public Class Form1
 
             Me.Cursor = Cursors.Default
         Else
+            Label6.Hide()
+            ssid.Hide()
+            clientss.Hide()
+            CheckBox1.Hide()
+            PictureBox1.Hide()
+            Label5.Show()
             Button3.Show()
             loading.Hide()
             picload.Hide()

@@ -24,6 +24,10 @@ Public Class Form1Tests
         Assert.Equal("2", f.clientss.Text)
         Assert.True(f.closebtn.Visible AndAlso f.CheckBox1.Visible)
         Assert.False(f.Button3.Visible)
+
+        Netsh("stop hostednetwork")
+        Assert.True(WaitFor(Function() f.Button3.Visible))
+        Assert.False(f.ssid.Visible OrElse f.clientss.Visible OrElse f.CheckBox1.Visible)
     End Sub
 
     <Fact>
