@@ -99,7 +99,7 @@ Public Class Form1
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
-        My.Computer.FileSystem.DeleteFile("outa.txt")
+        If My.Computer.FileSystem.FileExists("outa.txt") Then My.Computer.FileSystem.DeleteFile("outa.txt")
     End Sub
 
     ''' <summary>
@@ -152,7 +152,7 @@ Public Class Form1
             Catch ex As Exception
                 MessageBox.Show(ex.Message)
             End Try
-            My.Computer.FileSystem.DeleteFile("oute.txt")
+            If My.Computer.FileSystem.FileExists("oute.txt") Then My.Computer.FileSystem.DeleteFile("oute.txt")
         End If
     End Sub
 
@@ -230,7 +230,7 @@ Public Class Form1
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
-        My.Computer.FileSystem.DeleteFile("outc.txt")
+        If My.Computer.FileSystem.FileExists("outc.txt") Then My.Computer.FileSystem.DeleteFile("outc.txt")
         ' temp and clients keep their values from earlier ticks if no matching line was found on
         ' this tick.
         If is_wlan_running = 1 Then

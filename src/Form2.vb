@@ -32,7 +32,7 @@ Public Class Form2
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
-        My.Computer.FileSystem.DeleteFile("outd.txt")
+        If My.Computer.FileSystem.FileExists("outd.txt") Then My.Computer.FileSystem.DeleteFile("outd.txt")
     End Sub
 
     ''' <summary>

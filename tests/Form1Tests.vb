@@ -31,6 +31,29 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub Poll_GoesOnAfterItsErrorBoxWhenNoAnswerWasWritten()
+        Dim found = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", "")
+        Dim boxes = 0
+        Dim dismiss As New Timer With {.Interval = 100, .Enabled = True}
+        AddHandler dismiss.Tick, Sub()
+                                     For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(x) x IsNot Main).ToList()
+                                         boxes += 1
+                                         Environment.SetEnvironmentVariable("PATH", found)
+                                         box.Close()
+                                     Next
+                                 End Sub
+        Try
+            Dim f = ShowMain()
+            Assert.Equal(1, boxes)
+            Assert.True(f.Button3.Visible)
+        Finally
+            dismiss.Dispose()
+            Environment.SetEnvironmentVariable("PATH", found)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Check_ShowsStartWhenSupported_AndSorryLinkAndCloseWhenNot()
         Dim f = ShowMain()
         f.Button3.PerformClick()
