@@ -228,7 +228,10 @@ Public Class Form1
             Next
             myReader.Close()
         Catch ex As Exception
+            ' Stopped while the box is open, so its message loop starts no further tick.
+            Timer1.Stop()
             MessageBox.Show(ex.Message)
+            Timer1.Start()
         End Try
         If My.Computer.FileSystem.FileExists("outc.txt") Then My.Computer.FileSystem.DeleteFile("outc.txt")
         ' temp and clients keep their values from earlier ticks if no matching line was found on
