@@ -194,6 +194,7 @@ Public Class Form1
                 myprocess.Kill()
             End If
             myStreamWriter.Flush()
+            myprocess.Close()
             Dim susp As String
             Dim myReader As New System.IO.StreamReader("outc.txt")
             susp = myReader.ReadToEnd()
