@@ -5,7 +5,7 @@ Public Class Form1
     Dim status As Integer
     Dim parts() As String
     Dim temp1 As String
-    Dim temp As String
+    Dim ssidName As String
     Dim status2 As Integer
     Dim clients As String
     ''' <summary>
@@ -72,12 +72,12 @@ Public Class Form1
                 myprocess.Kill()
             End If
             myStreamWriter.Flush()
-            Dim susp As String
+            Dim netshOutput As String
             Dim myReader As New System.IO.StreamReader("outa.txt")
-            susp = myReader.ReadToEnd()
+            netshOutput = myReader.ReadToEnd()
             ' Reset before parsing, so a second Check click starts from unsupported.
             status = 0
-            parts = susp.Split(New String() {System.Environment.NewLine}, StringSplitOptions.None)
+            parts = netshOutput.Split(New String() {System.Environment.NewLine}, StringSplitOptions.None)
             Dim line As String
             For Each line In parts
                 If line.Contains("Hosted network supported") And line.Contains("Yes") Then
@@ -131,11 +131,11 @@ Public Class Form1
                     myprocess.Kill()
                 End If
                 myStreamWriter.Flush()
-                Dim susp As String
+                Dim netshOutput As String
                 Dim myReader As New System.IO.StreamReader("oute.txt")
-                susp = myReader.ReadToEnd()
+                netshOutput = myReader.ReadToEnd()
                 status2 = 0
-                parts = susp.Split(New String() {System.Environment.NewLine}, StringSplitOptions.None)
+                parts = netshOutput.Split(New String() {System.Environment.NewLine}, StringSplitOptions.None)
                 Dim line As String
                 For Each line In parts
                     ' Matches the netsh confirmation line. Timer1 is stopped here so no further
@@ -195,12 +195,12 @@ Public Class Form1
             End If
             myStreamWriter.Flush()
             myprocess.Close()
-            Dim susp As String
+            Dim netshOutput As String
             Dim myReader As New System.IO.StreamReader("outc.txt")
-            susp = myReader.ReadToEnd()
+            netshOutput = myReader.ReadToEnd()
             status2 = 0
             is_wlan_running = 0
-            parts = susp.Split(New String() {System.Environment.NewLine}, StringSplitOptions.None)
+            parts = netshOutput.Split(New String() {System.Environment.NewLine}, StringSplitOptions.None)
             Dim line As String
             For Each line In parts
                 If line.Contains("Status") And line.Contains("Started") Then
@@ -211,11 +211,11 @@ Public Class Form1
                 ' removed.
                 If line.Contains(" SSID") Then
                     line = Trim(line)
-                    temp = line.Replace("SSID name", "")
-                    temp = Trim(temp)
-                    temp = temp.Replace(Chr(34), "")
-                    temp = temp.Replace(":", "")
-                    temp = Trim(temp)
+                    ssidName = line.Replace("SSID name", "")
+                    ssidName = Trim(ssidName)
+                    ssidName = ssidName.Replace(Chr(34), "")
+                    ssidName = ssidName.Replace(":", "")
+                    ssidName = Trim(ssidName)
                 End If
                 ' Example: "    Number of clients      : 2" leaves "2". The text is shown as is
                 ' and is never parsed as a number.
@@ -235,7 +235,7 @@ Public Class Form1
             Timer1.Start()
         End Try
         If My.Computer.FileSystem.FileExists("outc.txt") Then My.Computer.FileSystem.DeleteFile("outc.txt")
-        ' temp and clients keep their values from earlier ticks if no matching line was found on
+        ' ssidName and clients keep their values from earlier ticks if no matching line was found on
         ' this tick.
         If is_wlan_running = 1 Then
             Label6.Show()
@@ -245,7 +245,7 @@ Public Class Form1
             Label5.Hide()
             Button3.Hide()
             PictureBox1.Show()
-            ssid.Text = temp
+            ssid.Text = ssidName
             clientss.Text = clients
             start.Hide()
             closebtn.Show()

@@ -20,11 +20,11 @@ Public Class Form2
             myStreamWriter.Write("Exit" + System.Environment.NewLine)
             myprocess.WaitForExit()
             Dim myReader As New System.IO.StreamReader("outd.txt")
-            Dim susp As String = myReader.ReadToEnd()
+            Dim netshOutput As String = myReader.ReadToEnd()
             myReader.Close()
-            answer.Text = Trim(susp)
+            answer.Text = Trim(netshOutput)
             Dim line As String
-            For Each line In susp.Split(New String() {System.Environment.NewLine}, StringSplitOptions.None)
+            For Each line In netshOutput.Split(New String() {System.Environment.NewLine}, StringSplitOptions.None)
                 If line.Contains("network") And line.Contains("Started") Then
                     Me.Close()
                 End If
