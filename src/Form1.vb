@@ -213,7 +213,7 @@ Public Class Form1
                     line = Trim(line)
                     ssidName = line.Replace("SSID name", "")
                     ssidName = Trim(ssidName)
-                    ssidName = ssidName.Replace(Chr(34), "")
+                    ssidName = ssidName.Replace(ControlChars.Quote, "")
                     ssidName = ssidName.Replace(":", "")
                     ssidName = Trim(ssidName)
                 End If

@@ -16,7 +16,7 @@ Public Class Form2
             myprocess.Start()
             Dim myStreamWriter As System.IO.StreamWriter = myprocess.StandardInput
             myStreamWriter.AutoFlush = True
-            myStreamWriter.Write("netsh wlan set hostednetwork mode=allow ssid=" + Chr(34) + netname.Text + Chr(34) + " key=" + Chr(34) + netkey.Text + Chr(34) + " >  outd.txt && netsh wlan start hostednetwork >>  outd.txt" + System.Environment.NewLine)
+            myStreamWriter.Write("netsh wlan set hostednetwork mode=allow ssid=" + ControlChars.Quote + netname.Text + ControlChars.Quote + " key=" + ControlChars.Quote + netkey.Text + ControlChars.Quote + " >  outd.txt && netsh wlan start hostednetwork >>  outd.txt" + System.Environment.NewLine)
             myStreamWriter.Write("Exit" + System.Environment.NewLine)
             myprocess.WaitForExit()
             Dim myReader As New System.IO.StreamReader("outd.txt")
