@@ -4,9 +4,7 @@ Public Class Form1
     ''' </summary>
     Dim status As Integer
     Dim parts() As String
-    Dim temp1 As String
     Dim ssidName As String
-    Dim status2 As Integer
     Dim clients As String
     ''' <summary>
     ''' Set by each Timer1_Tick: 1 when netsh reports the status as Started, otherwise 0.
@@ -134,7 +132,6 @@ Public Class Form1
                 Dim netshOutput As String
                 Dim myReader As New System.IO.StreamReader("oute.txt")
                 netshOutput = myReader.ReadToEnd()
-                status2 = 0
                 parts = netshOutput.Split(New String() {System.Environment.NewLine}, StringSplitOptions.None)
                 Dim line As String
                 For Each line In parts
@@ -198,7 +195,6 @@ Public Class Form1
             Dim netshOutput As String
             Dim myReader As New System.IO.StreamReader("outc.txt")
             netshOutput = myReader.ReadToEnd()
-            status2 = 0
             is_wlan_running = 0
             parts = netshOutput.Split(New String() {System.Environment.NewLine}, StringSplitOptions.None)
             Dim line As String
